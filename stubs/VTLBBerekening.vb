@@ -46,7 +46,6 @@ Public Class VTLBBerekening
         Uitvoer.schLeeftijd = Leeftijd(Invoer.schGeboortedatum, iDatum)
         Uitvoer.parLeeftijd = Leeftijd(Invoer.parGeboortedatum, iDatum)
         Uitvoer.kndAantalInwonend = Invoer.kndInwonendAantal
-        Uitvoer.berFoutCode = 0
     End Sub
 
     Public Sub GeefParameterWaarde(iDatumBerekening As Integer, iParameternummer As Integer, ByRef dWaarde As Double) Implements IVTLBBerekening.GeefParameterWaarde
