@@ -37,9 +37,10 @@ Public Class Form1
 
         If (aTUitvoerRec.berFoutCode) <> 0 Then
             TextBox1.Text = aTUitvoerRec.berFoutCode
+        Else
+            ' Shown as major.minor.release.
+            TextBox1.Text = aTUitvoerRec.berPlugInVersieMajor & "." & aTUitvoerRec.berPlugInVersieMinor & "." & aTUitvoerRec.berPlugInVersieRelease
         End If
-        ' Shown as major.minor.release.
-        TextBox1.Text = aTUitvoerRec.berPlugInVersieMajor & "." & aTUitvoerRec.berPlugInVersieMinor & "." & aTUitvoerRec.berPlugInVersieRelease
 
         TextBox2.Text = aTUitvoerRec.schLeeftijd
 
